@@ -25,6 +25,8 @@ Public Class frmAbout
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' The form has no control box, so this button is the only way to close the dialog.
+        ' Closing before disposing lets Mono enable the windows that ShowDialog disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 
