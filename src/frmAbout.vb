@@ -7,7 +7,7 @@ Public Class frmAbout
         ' paint.
         Dim blend As New System.Drawing.Drawing2D.LinearGradientBrush(New Drawing.Rectangle(0, 0, PanelHead.Width, PanelHead.Height), FirstGradientColor, SecondGradientColor, 1.0F, False)
         e.Graphics.FillRectangle(blend, New Rectangle(1, 0, PanelHead.Width - 1, PanelHead.Height - 1))
-        e.Dispose()
+        blend.Dispose()
     End Sub
 
     Private Sub LinkURL_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkURL.LinkClicked
